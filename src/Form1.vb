@@ -41,10 +41,10 @@ Public Class Form1
         End Sub
 
         Private Sub Cella_Click(sender As Object, e As EventArgs)
-            sender.ForeColor = Color.Red
             SelectedDate = sender.Text & "/" & MonthNum & "/" & YrNum
             ' The previous cell is reset before ButtonNum takes the new tag.
             SwitchBack()
+            sender.ForeColor = Color.Red
             ButtonNum = sender.tag
 
         End Sub
