@@ -122,7 +122,7 @@ Public Class Form1
             Else
                 ' Mod 7 = 6 is Sunday and Mod 7 = 5 is Saturday. Today's colours win over weekend
                 ' shading.
-                If grid Mod 7 = 6 Or grid Mod 7 + 1 = 6 Then
+                If grid Mod 7 = 6 Or grid Mod 7 = 5 Then
                     Cella(grid).ForeColor = Color.DarkBlue
                     Cella(grid).BackColor = Color.LightGray
                     Else
